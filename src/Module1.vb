@@ -83,7 +83,6 @@ Public InitialValues(5) As StartingValues
 Public prev As PrevalenceStructure
 Public ErrorMsg As New ErrorMsg
 Public flag As New Flag
-Public form1 As Form1
 Public gibbs As New gibbs
 Public inits As New Inits
 Public ask4ntests As New mtests
@@ -375,6 +374,7 @@ If (requestedAction = Action.getProblemDescription) Or (requestedAction = Action
         test.UsedTestLabel(0) = UsedTest(0).label
       If NTests > 1 Then
         test.testno = 2
+        test.FirstLoad = True
         Do
           test.ShowDialog()
           If test.DialogResult <> DialogResult.OK Then
@@ -390,6 +390,7 @@ If (requestedAction = Action.getProblemDescription) Or (requestedAction = Action
       End If
       If NTests > 2 Then
         test.testno = 3
+        test.FirstLoad = True
         Do
           test.ShowDialog()
           If test.DialogResult <> DialogResult.OK Then

@@ -58,7 +58,7 @@ Public Class gibbs
                     ErrMsg = "Thinning must be a positive integer (or null)."
                 End If
             Else
-                ErrMsg = "Thinning must be na positive integer (or null)."
+                ErrMsg = "Thinning must be a positive integer (or null)."
             End If
             ' Unlike ValidatedNIter, this function shows its own error message.
             If Not result Then PopUpErrorMsg(AnyCommaInThinning, ErrMsg, "Invalid entry", True)
