@@ -41,7 +41,7 @@ Partial Class ErrorMsg
         Me.Label6.ForeColor = System.Drawing.Color.DarkRed
         Me.Label6.Location = New System.Drawing.Point(32, 16)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(464, 16)
+        Me.Label6.Size = New System.Drawing.Size(464, 24)
         Me.Label6.TabIndex = 3
         Me.Label6.Text = "The WinBUGS run ended with an error"
         '

@@ -43,7 +43,7 @@ Partial Class NeedAlternateTempDir
         Me.Label6.ForeColor = System.Drawing.Color.DarkRed
         Me.Label6.Location = New System.Drawing.Point(32, 16)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(464, 16)
+        Me.Label6.Size = New System.Drawing.Size(464, 24)
         Me.Label6.TabIndex = 4
         Me.Label6.Text = "Temporary files need another folder"
         '

@@ -43,7 +43,7 @@ Partial Class NewVersionAvailable
         Me.Label6.ForeColor = System.Drawing.Color.DarkRed
         Me.Label6.Location = New System.Drawing.Point(32, 16)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(360, 16)
+        Me.Label6.Size = New System.Drawing.Size(360, 24)
         Me.Label6.TabIndex = 4
         Me.Label6.Text = "A new version is available"
         '

@@ -193,7 +193,7 @@
         Assert.AreEqual({"0.95", "0.02", "12", "0.8"}, {UsedTest(0).spec.mu, UsedTest(0).spec.sigma, UsedTest(1).sens.alpha, UsedTest(1).sens.mu})
         Assert.AreEqual({"12", "5", "3", "80"}, {CellCount(1, 1, 0), CellCount(1, 0, 0), CellCount(0, 1, 0), CellCount(0, 0, 0)})
         Assert.AreEqual({"1000", "10000"}, {BurnIn, NIter})
-        Assert.AreEqual({10, 2}, {thinning, nchains})
+        Assert.AreEqual({50, 2}, {thinning, nchains})
         Assert.IsFalse(WinBUGSGeneratedInits)
         Assert.AreEqual({"0.1", "0.85", "0.2", "0.9"}, {InitialValues(0).prev, InitialValues(0).c(1), InitialValues(1).prev, InitialValues(1).c(1)})
         Assert.IsFalse(PageTitleEqOutputFilePath)
@@ -359,6 +359,7 @@
                                                    Module1.flag.Ok.PerformClick()
                                                End Sub)
         Assert.AreEqual("Chains are ready", text)
+        Assert.AreEqual(DialogResult.OK, Module1.flag.DialogResult)
     End Sub
 
 End Class

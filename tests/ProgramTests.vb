@@ -35,17 +35,45 @@ Imports System.Runtime.InteropServices
         Click("Next >>")
         TypeInto("Next >>", "0.1", "0.9", "0.8")
         Click("Next >>")
-        Click("Output", 25, 10, "Problem description")
-        Click("Menu PopUp", 20, 12)
-        TypeInto("Save", IO.Path.Combine(work, "result"))
-        Click("Save")
-        Click("It's all fine. Proceed to Gibbs sampling >>")
-        Assert.IsTrue(program.WaitForExit(20000))
+        SaveAndProceed()
         Assert.AreEqual({"False", "output " & IO.Path.Combine(work, "result.odc"), "burnin 500", "niter 20000", "nchains 1", "thinning 25",
                          "count1 37", "count0 63", "prev False 2 18", "s0 False 45 5", "c0 False 90 10", "label0 MyTest",
                          "inits prev 1 0.1", "inits sens 1 1 0.9", "inits spec 1 1 0.8", "PageTitleEqOutputFilePath True"},
                         IO.File.ReadAllLines(IO.Path.Combine(work, "settings.txt")))
         Assert.AreEqual({"MyTest", "False", "45", "5", "False", "90", "10"}, IO.File.ReadAllLines(IO.Path.Combine(work, "tests.txt")).Skip(16))
+    End Sub
+
+    ''' <summary>
+    ''' PCR, the second of ELISA and PCR in the previous tests, is picked for test 1; the last of
+    ''' the test 2 list is then ELISA, as PCR is left out of it.
+    ''' </summary>
+    <Test> Public Sub TwoTestProblemLeavesTheFirstTestOutOfTheSecondList()
+        Click("Two")
+        Click("Enter prior information >>")
+        TypeInto("Next >>", "2", "18")
+        Click("Next >>")
+        Click("Tests previously used:", 10, 50, "Describe 2nd test >>")
+        Click("Describe 2nd test >>")
+        Click("Tests previously used:", 10, 35, "Enter data >>")
+        Xdo("key End")
+        Click("Enter data >>")
+        TypeInto("Gibbs sampler specifications >>", "12", "5", "3", "80")
+        Click("Gibbs sampler specifications >>")
+        Click("Enter initial values >>")
+        Click("Let WinBUGS generate the initial values")
+        Click("Next >>")
+        SaveAndProceed()
+        Dim settings() As String = IO.File.ReadAllLines(IO.Path.Combine(work, "settings.txt"))
+        Assert.That(settings, Has.Member("label0 PCR").And.Member("label1 ELISA").And.Member("inits wb").And.Member("count00 80"))
+    End Sub
+
+    Private Sub SaveAndProceed()
+        Click("Problem description", 25, 10)
+        Click("Menu PopUp", 20, 12)
+        TypeInto("Save", IO.Path.Combine(work, "result"))
+        Click("Save")
+        Click("It's all fine. Proceed to Gibbs sampling >>")
+        Assert.IsTrue(program.WaitForExit(20000))
     End Sub
 
     <Test> Public Sub ClosingTheFirstScreenAndCancellingWritesCancelled()
@@ -56,9 +84,13 @@ Imports System.Runtime.InteropServices
         Assert.AreEqual({"CANCELLED"}, IO.File.ReadAllLines(IO.Path.Combine(work, "settings.txt")))
     End Sub
 
-    ''' <summary>Clicks the control or window whose name is the text given, at x, y within window.</summary>
-    Private Sub Click(ByVal text As String, Optional ByVal x As Integer = 5, Optional ByVal y As Integer = 5, Optional ByVal window As String = Nothing)
-        Xdo("mousemove --window " & Find(If(window, text)) & " " & x & " " & y & " click 1")
+    ''' <summary>
+    ''' Clicks at x, y within the control or window named text, once the screen holding the control
+    ''' named screen is up.
+    ''' </summary>
+    Private Sub Click(ByVal text As String, Optional ByVal x As Integer = 5, Optional ByVal y As Integer = 5, Optional ByVal screen As String = Nothing)
+        If screen IsNot Nothing Then Find(screen)
+        Xdo("mousemove --window " & Find(text) & " " & x & " " & y & " click 1")
     End Sub
 
     ''' <summary>Waits for the screen holding the control named control, then types the values into its boxes in tab order.</summary>
