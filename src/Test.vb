@@ -54,7 +54,7 @@ Public Class Test
         Dim DuplicatedLabel As Boolean
         Dim TestRoleStr As String
 
-		' The list is built only once per form instance.
+		' The list is built when FirstLoad is set, which main does again for each test number.
 		If FirstLoad Then
 			' load tests previously used into "PreviousTests" list
 			PreviousTests.Items.Clear()
