@@ -1,4 +1,3 @@
-Imports System.Runtime.InteropServices
 
 ''' <summary>
 ''' Runs the built program as the calling package starts it (action 1), on the display that the
