@@ -1,4 +1,3 @@
-
 ''' <summary>
 ''' Runs the built program as the calling package starts it (action 1), on the display that the
 ''' test command provides, and works its screens with xdotool as a user would.
