@@ -1103,8 +1103,8 @@ Dim tmpVersion As String
 If Not wwwVersion = Pkg.CurrentVersion Then
   tmpVersion = Pkg.CurrentVersion
   ' Dot-separated parts are compared as integers from left to right, and the loop ends at the
-  ' first part that differs. A part that has run out counts as -1. So "1.10" beats "1.9" (10 > 9),
-  ' and "1.2.0" beats "1.2" (0 > -1).
+  ' first part that differs, or when both have run out. A part that has run out counts as -1. So
+  ' "1.10" beats "1.9" (10 > 9), "1.2.0" beats "1.2" (0 > -1), and "1.00" equals "1.0".
   Do While Not versionLoop
     dotMatch = Regex.Match(wwwVersion, "\.")
     Dim wwwMajor As Integer
@@ -1130,6 +1130,8 @@ If Not wwwVersion = Pkg.CurrentVersion Then
     End If
     If wwwMajor <> tmpMajor Then
       qualifies = (wwwMajor > tmpMajor)
+      versionLoop = True
+    ElseIf wwwMajor = -1 Then
       versionLoop = True
     End If
   Loop

@@ -76,6 +76,8 @@ Public Class Moments2Parms
 
         ErrorMsg = String.Empty
 
+        ' Both cells emptied by hand are ignored, as after Clear.
+        If Me.mu.TextLength = 0 And Me.sigma.TextLength = 0 Then AnyChange = False
         ' With no edits the form closes and alpha and beta stay as the caller set them.
         If Me.AnyChange Then
             If VB.IsNumeric(Me.mu.Text) And VB.IsNumeric(Me.sigma.Text) Then

@@ -52,7 +52,10 @@ Public Class Prevalence
         ' Reads the list file and fills the list only once per instance, so a later Load does not
         ' add the entries twice.
         If FirstLoad Then
-            OriginalLabel = True
+            ' Hand edits are tracked from the start, so they drop the moments flag, and a label
+            ' typed on a new problem stays. Revisiting restores both below.
+            OriginalLabel = False
+            MonitoringAlphaBetaChanges = True
             If IO.File.Exists(PreviousDiseasesList) Then
 
                 ' The first line is skipped and the second is the record count. Each record is a
@@ -153,6 +156,7 @@ Public Class Prevalence
                 Me.sigma = momentsForm.sigma.Text
                 Me.DefinedThroughMoments = True
             End If
+            momentsForm.Dispose()
         Else
             PopUpErrorMsg(Me.CommaUsedInNumericEntry, "Both beta parameters must be numeric (or left undefined).", "Invalid entry", False)
         End If

@@ -190,6 +190,7 @@ Public Class Test
                 SensMu = Tmp.mu.Text
                 SensSigma = Tmp.sigma.Text
             End If
+            Tmp.Dispose()
         Else
             PopUpErrorMsg(CommaUsedInNumericEntry, "Both Sensitivity beta parameters must be numeric.", "Invalid entry", False)
         End If
@@ -217,8 +218,9 @@ Public Class Test
 			Me.Hide()
 			Tmp.ShowDialog()
 			Me.Show()
-			' Any positive pair returned replaces the boxes.
-			If Tmp.alpha > 0 And Tmp.beta > 0 Then
+			' Results replace the boxes only when the dialog reports a change and both values are
+			' positive, as for sensitivity.
+			If Tmp.AnyChange And Tmp.alpha > 0 And Tmp.beta > 0 Then
 				SpecAlpha.Text = CStr(Tmp.alpha)
 				SpecBeta.Text = CStr(Tmp.beta)
 				' Must follow the text assignments, whose TextChanged handler clears this flag.
@@ -226,6 +228,7 @@ Public Class Test
 				SpecMu = Tmp.mu.Text
 				SpecSigma = Tmp.sigma.Text
 			End If
+			Tmp.Dispose()
         Else
             PopUpErrorMsg(CommaUsedInNumericEntry, "Both Specificity beta parameters must be numeric.", "Invalid entry", False)
         End If

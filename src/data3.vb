@@ -90,9 +90,12 @@ Partial Public Class data3
 
             FirstLoad = False
 
+        Else
+            tresimg1.Dispose()
+            tresimg0.Dispose()
         End If
 
-        If Len(testlabel(0)) > 0 Or Len(testlabel(1)) > 0 Then
+        If Len(testlabel(0)) > 0 Or Len(testlabel(1)) > 0 Or Len(testlabel(2)) > 0 Then
             If Len(testlabel(0)) > 0 Then lblstr = "Test 1: " & ShortTxt(testlabel(0), maxlbllth)
             If Len(testlabel(1)) > 0 Then
                 If Len(lblstr) > 0 Then lblstr = lblstr & vbCrLf

@@ -51,8 +51,8 @@ Partial Public Class mtests
 
     ''' <summary>
     ''' Reloads a former analysis from the parameter block inside an HTML output file.
-    ''' RevisitingProblem becomes True only when the marker line is found, and callers check it
-    ''' after this call. A missing file loads nothing.
+    ''' RevisitingProblem becomes True only when the marker line is found and the lines after it
+    ''' read, and callers check it after this call. A missing file loads nothing.
     ''' </summary>
     Private Sub ReadBDTOutputFile(ByVal htmlfilename As String)
         Dim rline(6) As String : Dim i, j, k, m, NCells As Integer
@@ -64,6 +64,8 @@ Partial Public Class mtests
                 If LineInput(1) = "<!-- BayesDiagnosticTests Revisiting Parms" Then RevisitingProblem = True : Exit Do
             Loop
             If RevisitingProblem Then
+                ' A short or malformed line after the marker makes the file invalid; it is closed below.
+                Try
                 ' After the marker, every field is read by position, so a change in line order
                 ' shifts all later values. This first line is skipped because NTests follows on
                 ' the next line.
@@ -140,6 +142,9 @@ Partial Public Class mtests
                 If Not PageTitleEqOutputFilePath Then
                     PageTitle = LineInput(1)
                 End If
+                Catch ex As Exception
+                    RevisitingProblem = False
+                End Try
             End If
             FileClose(1)
         End If

@@ -40,12 +40,22 @@
                    f.SensBeta.Text = "8"
                    f.SpecAlpha.Text = "90"
                    f.SpecBeta.Text = "10"
+                   f.momentstoparmsSpec.PerformClick()
+               End Sub,
+               Sub()
+                   Dim m As Moments2Parms = Top(Of Moments2Parms)()
+                   m.Clear.PerformClick()
+                   m.Ok.PerformClick()
+               End Sub,
+               Sub()
                    f.DiagnosticTestLabel.Text = "PCR"
                    f.NextTest.PerformClick()
                End Sub)
         Assert.AreEqual({"2", "8", "PCR"}, {UsedTest(0).sens.alpha, UsedTest(0).sens.beta, UsedTest(0).label})
         Assert.AreEqual(0.2, CDbl(UsedTest(0).sens.mu), 0.000001)
         Assert.AreEqual(0.1206, CDbl(UsedTest(0).sens.sigma), 0.0001)
+        ' The specificity converter left with Clear and Ok changes nothing.
+        Assert.IsFalse(UsedTest(0).spec.DefinedThroughMoments)
         Assert.AreEqual(0.9, CDbl(UsedTest(0).spec.mu), 0.000001)
     End Sub
 
@@ -126,6 +136,16 @@
                Sub() f.proceed.PerformClick())
         Assert.AreEqual({"12", "12", "0.5", "0.1"}, {prev.prev.alpha, prev.prev.beta, prev.prev.mu, prev.prev.sigma})
         Assert.IsTrue(prev.prev.DefinedThroughMoments)
+
+        ' Back on the screen, a label typed and then alpha edited by hand: the values are no
+        ' longer the moments'.
+        Run(f, Sub()
+                   f.DiseaseLabel.Text = "Flu"
+                   f.alpha.Text = "3"
+                   f.proceed.PerformClick()
+               End Sub)
+        Assert.AreEqual({"3", "12", "Flu"}, {prev.prev.alpha, prev.prev.beta, prev.label})
+        Assert.IsFalse(prev.prev.DefinedThroughMoments)
     End Sub
 
     <Test> Public Sub PreviousDiseaseIsPickedFromTheList()
@@ -183,8 +203,12 @@
     End Sub
 
     <Test> Public Sub FormerAnalysisDroppedOnTheLabelGoesStraightToReview()
+        Dim malformed As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(malformed, "<!-- BayesDiagnosticTests Revisiting Parms" & vbLf & "2" & vbLf & "2" & vbLf & "TB" & vbLf & "True 2" & vbLf)
         Dim f As New mtests
-        Dim result As DialogResult = Run(f, Sub() DropFile(f.Label1, Repo("stubs/former-analysis.html")))
+        Dim result As DialogResult = Run(f, Sub() DropFile(f.Label1, malformed),
+                                         Sub() DropFile(f.Label1, Repo("stubs/former-analysis.html")))
+        Assert.AreEqual({malformed & ": not a valid BayesDiagnosticTests output file."}, Messages)
         Assert.AreEqual(DialogResult.OK, result)
         Assert.IsTrue(RevisitingProblem)
         Assert.AreEqual(2, NTests)

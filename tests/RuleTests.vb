@@ -164,9 +164,10 @@
         Assert.AreEqual({True, False, False, True}, {IsIntegerStr("3.0"), IsIntegerStr("2.5"), IsIntegerStr("abc"), IsIntegerStr("-4")})
     End Sub
 
-    <Test> Public Sub WebVersionIsComparedPartByPart()
+    <Test, Timeout(10000)> Public Sub WebVersionIsComparedPartByPart()
         Dim cases(,) As Object = {{"1.9", "1.10", True}, {"1.10", "1.9", False}, {"1.9", "1.9", False},
-                                  {"1.2", "1.2.0", True}, {"1.2.1", "1.2", False}, {"2.0", "10.0", True}}
+                                  {"1.2", "1.2.0", True}, {"1.2.1", "1.2", False}, {"2.0", "10.0", True},
+                                  {"1.0", "1.00", False}}
         For i As Integer = 0 To cases.GetUpperBound(0)
             Pkg.CurrentVersion = CStr(cases(i, 0))
             Assert.AreEqual(cases(i, 2), VersionOnTheWebIsMoreRecent(CStr(cases(i, 1))), cases(i, 0) & " vs " & cases(i, 1))
