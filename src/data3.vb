@@ -37,8 +37,7 @@ Partial Public Class data3
     Private Sub data3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim lblstr As String = String.Empty
         Dim maxlbllth As Integer = 75
-        Dim tresimg1 As New Bitmap(DiagTestResultIcon(1))
-        Dim tresimg0 As New Bitmap(DiagTestResultIcon(0))
+        Dim tresimg1, tresimg0 As Bitmap
 
         For i As Integer = 0 To 2
             testlabel(i) = UsedTest(i).label
@@ -51,7 +50,10 @@ Partial Public Class data3
         ' counts already typed.
         If FirstLoad Then
             ' Row n follows the text boxes from top (tppp) to bottom (tnnn), and column k is test
-            ' k. The icon index equals that test's CellCount index for the row.
+            ' k. The icon index equals that test's CellCount index for the row. The icons are
+            ' read here alone, as later loads keep them.
+            tresimg1 = New Bitmap(DiagTestResultIcon(1))
+            tresimg0 = New Bitmap(DiagTestResultIcon(0))
             img11.BackgroundImage = tresimg1
             img12.BackgroundImage = tresimg1
             img13.BackgroundImage = tresimg1
@@ -90,9 +92,6 @@ Partial Public Class data3
 
             FirstLoad = False
 
-        Else
-            tresimg1.Dispose()
-            tresimg0.Dispose()
         End If
 
         If Len(testlabel(0)) > 0 Or Len(testlabel(1)) > 0 Or Len(testlabel(2)) > 0 Then
