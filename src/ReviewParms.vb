@@ -20,16 +20,16 @@ Public Class ReviewParms
         Dim colw1 As Integer = 21
         Dim colw2 As Integer = 34
         Dim labelw As Integer = 50
-        Dim startn As Integer = 16
+        Dim initsX As Integer = 16
         Const dataX As Integer = 16
-        Dim gibbsY As Integer = 528
-        Dim tTech As Integer = 376
-        Dim dataw As Integer = 584
-        Dim datah As Integer = 248
-        Dim sumw As Integer = 344
-        Dim sumh As Integer = 192
-        Dim gbtop As Integer = 88
-        Dim xtra As Integer = 16
+        Dim initsY As Integer = 528
+        Dim techX As Integer = 376
+        Dim techY As Integer = 584
+        Dim dataY As Integer = 248
+        Dim initsW As Integer = 344
+        Dim initsH As Integer = 192
+        Dim ch1X As Integer = 88
+        Dim ch1Y As Integer = 16
 
         'diseaseLabel
         DefineLabel(lblTPrev.Text, prev.label, "Prevalence", labelw)
@@ -97,28 +97,28 @@ Public Class ReviewParms
 
         '           param  grids -----------------------
         If NTests = 1 Then
-            gibbsY -= 136
-            dataw = 288
-            sumh = 128
+            initsY -= 136
+            techY = 288
+            initsH = 128
         ElseIf NTests = 2 Then
-            gibbsY -= 120
-            dataw = 376
-            sumh = 160
+            initsY -= 120
+            techY = 376
+            initsH = 160
 
         End If
 
         '                -------------------   data
         If NTests = 1 Then
-            data1.Location = New Drawing.Point(dataX, datah)
+            data1.Location = New Drawing.Point(dataX, dataY)
             data1.Visible = True
             DefineLabel(lbl1_1.Text, UsedTest(0).label, "Test 1", colw2)
         ElseIf NTests = 2 Then
-            data2.Location = New Drawing.Point(dataX, datah)
+            data2.Location = New Drawing.Point(dataX, dataY)
             data2.Visible = True
             DefineLabel(lbl1_2.Text, UsedTest(0).label, "Test 1", colw1)
             DefineLabel(lbl2_2.Text, UsedTest(1).label, "Test 2", colw1)
         Else
-            data3.Location = New Drawing.Point(dataX, datah)
+            data3.Location = New Drawing.Point(dataX, dataY)
             data3.Visible = True
             DefineLabel(lbl1a_3.Text, UsedTest(0).label, "Test 1", colw1)
             DefineLabel(lbl2a_3.Text, UsedTest(1).label, "Test 2", colw1)
@@ -166,9 +166,8 @@ Public Class ReviewParms
         Else
             lblThinning.Text = "No thinning"
         End If
-        ' dataw serves as the Y coordinate here. The group sits at 288, 376 or 584 for one, two or
-        ' three tests.
-        TechnicalSettings.Location = New Drawing.Point(tTech, dataw)
+        ' The group sits at y = 288, 376 or 584 for one, two or three tests.
+        TechnicalSettings.Location = New Drawing.Point(techX, techY)
 
         ' starting values
 
@@ -178,18 +177,18 @@ Public Class ReviewParms
             ChangeCh4.Visible = (nchains >= 4)
             ChangeCh5.Visible = (nchains >= 5)
             If nchains = 1 Then
-                gbtop = 288
+                ch1X = 288
                 If NTests = 1 Then
-                    xtra = 104
+                    ch1Y = 104
                 ElseIf NTests = 2 Then
-                    xtra = 136
+                    ch1Y = 136
                 ElseIf NTests = 3 Then
-                    xtra = 168
+                    ch1Y = 168
                 End If
             End If
-            ' gbtop is the X and xtra the Y. With one chain the button moves to x=288, at y=104,
-            ' 136 or 168 for one, two or three tests. Otherwise it stays at (88, 16).
-            ChangeCh1.Location = New Drawing.Point(gbtop, xtra)
+            ' With one chain the button moves to x=288, at y=104, 136 or 168 for one, two or three
+            ' tests. Otherwise it stays at (88, 16).
+            ChangeCh1.Location = New Drawing.Point(ch1X, ch1Y)
         End If
 
         If Not WinBUGSGeneratedInits Then
@@ -205,8 +204,8 @@ Public Class ReviewParms
 
         If Not WinBUGSGeneratedInits Then
             InitialValues.Visible = True
-            InitialValues.Location = New Drawing.Point(startn, gibbsY)
-            InitialValues.Size = New Drawing.Size(sumw, sumh)
+            InitialValues.Location = New Drawing.Point(initsX, initsY)
+            InitialValues.Size = New Drawing.Size(initsW, initsH)
             WinBUGSGeneratedInitsGrp.Visible = False
 
             If nchains > 1 Then
@@ -219,7 +218,7 @@ Public Class ReviewParms
             End If
         Else
             WinBUGSGeneratedInitsGrp.Visible = True
-            WinBUGSGeneratedInitsGrp.Location = New Drawing.Point(startn, gibbsY)
+            WinBUGSGeneratedInitsGrp.Location = New Drawing.Point(initsX, initsY)
             InitialValues.Visible = False
         End If
         ' Restores the saved title choice only on the first Load. A later Load of this instance
@@ -257,7 +256,6 @@ Public Class ReviewParms
     ''' numeric text either way.
     ''' </summary>
     Private Function VerbatimBetaParms(ByVal DefinedThroughMoments As Boolean, ByVal m As String, ByVal s As String, ByVal a As String, ByVal b As String) As String
-        Dim Ires As String
         Dim Dalpha As Double = CDbl(a)
         Dim Dbeta As Double = CDbl(b)
         Dim m2, s2 As Double
@@ -273,8 +271,7 @@ Public Class ReviewParms
             s2 = CDbl(s)
         End If
 
-        Ires = "( a=" & Math.Round(Dalpha, dg) & ", b=" & Math.Round(Dbeta, dg) & ");  m=" & Math.Round(m2, dg) & ", s=" & Math.Round(s2, dg)
-        Return Ires
+        Return "( a=" & Math.Round(Dalpha, dg) & ", b=" & Math.Round(Dbeta, dg) & ");  m=" & Math.Round(m2, dg) & ", s=" & Math.Round(s2, dg)
     End Function
 
     ''' <summary>
