@@ -109,7 +109,7 @@ Public CWD As String = CurDir()
 ''' CStr(0.1) gives "0,1" where the current culture uses a comma as the decimal separator. This flag
 ''' then decides which separator input may use and how DecimalStr converts.
 ''' </summary>
-Public ItalianStyle As Boolean = CBool(CStr(0.1).IndexOf(",") >= 0)
+Public ItalianStyle As Boolean = CStr(0.1).IndexOf(",") >= 0
 Public RevisitingProblem As Boolean = False
 Public AnyPreviousTest As Boolean = False
 Public Pkg As PkgStructure
@@ -146,11 +146,11 @@ End Sub
 
 Sub main()
 Dim cmdArgs(), stealthOutfile As String
-Dim i, j, ntmptests, OneCmdArg As Integer
+Dim i, nchainsEntered, ntmptests, OneCmdArg As Integer
 Dim requestedAction As Integer
 
 cmdArgs = Environment.GetCommandLineArgs()
-j = 0
+nchainsEntered = 0
 OneCmdArg = 0
 
 InitializeActionCodes() 
@@ -466,10 +466,10 @@ If (requestedAction = Action.getProblemDescription) Or (requestedAction = Action
         End If
       Loop Until useinits.DialogResult = DialogResult.OK
 
-      ' j counts the chains that already have starting values. Later edits prompt only for chains
-      ' above j.
+      ' nchainsEntered counts the chains that already have starting values. Later edits prompt only
+      ' for chains above it.
       If WinBUGSGeneratedInits = False Then
-        j = nchains
+        nchainsEntered = nchains
         For i = 1 To nchains
           inits.chainno = i
           Do
@@ -502,9 +502,9 @@ If (requestedAction = Action.getProblemDescription) Or (requestedAction = Action
     ElseIf WinBUGSGeneratedInits = True Then
       ' With generated inits, no chain has entered values, so switching to manual entry later
       ' prompts for all chains.
-      j = 0
+      nchainsEntered = 0
     Else
-      j = nchains
+      nchainsEntered = nchains
     End If
     '--------------------------------------------------------------------------------------
     '  Review the "answers" provided in steps 1 and 2:
@@ -641,13 +641,13 @@ If (requestedAction = Action.getProblemDescription) Or (requestedAction = Action
             End If
           End If
         Loop Until gibbs.DialogResult = DialogResult.OK
-        If (WinBUGSGeneratedInits = False) And (nchains > j) Then
+        If (WinBUGSGeneratedInits = False) And (nchains > nchainsEntered) Then
           ' The review mode is switched off while new chains are entered and restored afterwards.
           warning.ReviewingParms = False            
           inits.ReviewingParms = False
           ' Only newly added chains are asked for. Values of chains above a reduced nchains stay
-          ' in InitialValues, which is why j is never lowered.
-          For i = j + 1 To nchains
+          ' in InitialValues, which is why nchainsEntered is never lowered.
+          For i = nchainsEntered + 1 To nchains
             inits.chainno = i
             Do
               inits.ShowDialog()
@@ -663,7 +663,7 @@ If (requestedAction = Action.getProblemDescription) Or (requestedAction = Action
           Next i
           inits.ReviewingParms = True
           warning.ReviewingParms = True
-          j = nchains
+          nchainsEntered = nchains
         End If
             
       ElseIf ReviewParms.changeparm = 5 Then
@@ -727,10 +727,10 @@ If (requestedAction = Action.getProblemDescription) Or (requestedAction = Action
           End If
         Loop Until useinits.DialogResult = DialogResult.OK
 
-        If (WinBUGSGeneratedInits = False) And (nchains > j) Then
+        If (WinBUGSGeneratedInits = False) And (nchains > nchainsEntered) Then
           warning.ReviewingParms = False
           inits.ReviewingParms = False
-          For i = j + 1 To nchains
+          For i = nchainsEntered + 1 To nchains
             inits.chainno = i
             Do
               inits.ShowDialog()
@@ -746,7 +746,7 @@ If (requestedAction = Action.getProblemDescription) Or (requestedAction = Action
           Next i
           inits.ReviewingParms = True
           warning.ReviewingParms = True
-          j = nchains
+          nchainsEntered = nchains
         End If
   
       ElseIf ReviewParms.changeparm >= 301 And ReviewParms.changeparm <= 305 Then
@@ -1004,11 +1004,10 @@ End Function
 
 Private Sub PrintInits(ByRef target As String, ByVal z As String, _
   ByVal cond As Boolean)
-Dim i As Integer = 4
 If cond And (Len(z) > 0) Then    
   ' The value is rounded to 4 decimals for display, so 0.123456 shows as 0.1235. Chains beyond
   ' nchains, or empty values, give a blank field.
-  target = CStr(Math.Round(CDbl(z), i))    
+  target = CStr(Math.Round(CDbl(z), 4))    
 Else
   target = String.Empty
 End If
@@ -1051,7 +1050,7 @@ Dim webClient As New WebClient()
 Dim changelog As String = String.Empty
 Try  
   ' A failed download leaves changelog empty, so the check quietly reports no newer version.
-  changelog = System.Text.Encoding.ASCII.GetString(webClient.DownloadData(Pkg.ChangeLog)) & String.Empty
+  changelog = System.Text.Encoding.ASCII.GetString(webClient.DownloadData(Pkg.ChangeLog))
 Catch e As Exception
   MoreRecentVersionAvailable = False
 End Try  
