@@ -59,8 +59,7 @@ Public Class Data2
     Private Function ValidatedData() As Boolean
         Dim val(3) As String
         Dim i As Integer
-        ' err stays True while every cell passes; it is the result.
-        Dim err As Boolean = True
+        Dim valid As Boolean = True
         Dim errmsg As String = String.Empty
         Dim decerr As Boolean = False
 
@@ -73,25 +72,25 @@ Public Class Data2
         For i = 0 To UBound(val)
             If IsNumeric(val(i)) Then
                 If ForbiddenDecimalCharacter(val(i), "") Then
-                    err = False
+                    valid = False
                     decerr = True
                 ElseIf IsIntegerStr(val(i)) Then
-                    If CInt(val(i)) < 0 Then err = False
+                    If CInt(val(i)) < 0 Then valid = False
                 Else
-                    err = False
+                    valid = False
                     errmsg = "Each cell must be integer."
                 End If
             Else
-                err = False
+                valid = False
             End If
-            If Not err Then Exit For
+            If Not valid Then Exit For
         Next
-        If Not err Then
+        If Not valid Then
             ' Only the non-integer case sets its own message.
             If errmsg.Length = 0 Then errmsg = "Each cell must be given a numeric (and positive) value."
             PopUpErrorMsg(decerr, errmsg, "Invalid entry", True)
         End If
-        ValidatedData = err
+        ValidatedData = valid
     End Function
     Private Function ShortTxt(ByVal txt As String, ByVal maxl As Integer) As String
         If Len(txt) > maxl Then

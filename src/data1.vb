@@ -48,26 +48,26 @@ Public Class data1
         'This function verifies that the given data input into data1 form is
         'valid so that the calculations will work properly.
 
-        Dim Prior(1) As String
+        Dim Cell(1) As String
         Dim i As Integer, Valid As Boolean = True, ErrorMsg As String = String.Empty, PopUp As Boolean = False
 
 
 
-        Prior(0) = tn.Text
-        Prior(1) = tp.Text
+        Cell(0) = tn.Text
+        Cell(1) = tp.Text
 
 
         ' Index 0 is tn and 1 is tp, so the negative count is checked and reported first. Zero
         ' passes; only non-numeric, negative, non-integer or forbidden-decimal-character entries
         ' fail.
-        For i = 0 To UBound(Prior)
-            If IsNumeric(Prior(i)) = True Then
-                If ForbiddenDecimalCharacter(Prior(i), "") = True Then
+        For i = 0 To UBound(Cell)
+            If IsNumeric(Cell(i)) = True Then
+                If ForbiddenDecimalCharacter(Cell(i), "") = True Then
                     PopUp = True
                     Valid = False
                 Else
-                    If IsIntegerStr(Prior(i)) Then
-                        If CInt(Prior(i)) < 0 Then
+                    If IsIntegerStr(Cell(i)) Then
+                        If CInt(Cell(i)) < 0 Then
                             Valid = False
                         End If
                     Else
