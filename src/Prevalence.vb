@@ -121,11 +121,8 @@ Public Class Prevalence
 
     Private Sub momentstoparms_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles momentstoparms.Click
         Dim momentsForm As New Moments2Parms
-        Dim OK As Boolean
 
-        OK = PreValidatedParms()
-
-        If OK Then
+        If PreValidatedParms() Then
             If Not Me.DefinedThroughMoments Then
                 ' A nonzero alpha length implies beta is numeric too, because the check above
                 ' rejects one filled box alone.

@@ -100,7 +100,7 @@ Public Class gibbs
                 dropped.Text = BurnIn
                 ' 0 is what Thin stores for the "no thinning" entry, so it is shown again as that
                 ' list entry.
-                If thinning = "0" Then
+                If thinning = 0 Then
                     Me.thinninglist.Text = "no thinning"
                 Else : Me.thinninglist.Text = CStr(thinning)
                 End If

@@ -33,8 +33,7 @@ Partial Public Class mtests
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
-        Dim P As Process
-        P = Process.Start(InstructionsManual)
+        Process.Start(InstructionsManual)
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
@@ -55,7 +54,7 @@ Partial Public Class mtests
     ''' read, and callers check it after this call. A missing file loads nothing.
     ''' </summary>
     Private Sub ReadBDTOutputFile(ByVal htmlfilename As String)
-        Dim rline(6) As String : Dim i, j, k, m, NCells As Integer
+        Dim rline(6) As String : Dim i, j, m, NCells As Integer
         Dim Ntrue(2) As Integer
 
         If File.Exists(htmlfilename) Then
@@ -71,7 +70,7 @@ Partial Public Class mtests
                 ' the next line.
                 LineInput(1) 'read in NTests: input variable redundant with information in this section
                 NTests = LineInput(1)
-                prev.label = "" & LineInput(1).Trim
+                prev.label = LineInput(1).Trim
                 prev.OriginalLabel = True
                 rline = LineInput(1).Split
                 prev.prev.DefinedThroughMoments = CType(rline(0), Boolean)
@@ -82,7 +81,7 @@ Partial Public Class mtests
                     prev.prev.sigma = DecimalStr(rline(4), True)
                 End If
                 For i = 0 To NTests - 1
-                    UsedTest(i).label = "" & LineInput(1).Trim
+                    UsedTest(i).label = LineInput(1).Trim
                     UsedTest(i).OriginalLabel = True
                     rline = LineInput(1).Split
                     UsedTest(i).sens.DefinedThroughMoments = CType(rline(0), Boolean)
