@@ -29,7 +29,7 @@ Public Class SettingPaths
         System.Diagnostics.Process.Start(InstallInstructions)
     End Sub
 
-    Private Sub MyLabel_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles WinBugsBrowse.DragEnter
+    Private Sub WinBugsBrowse_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles WinBugsBrowse.DragEnter
         ' Without the Copy effect, DragDrop never fires for the button.
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
     End Sub

@@ -248,10 +248,10 @@ Public Class Test
             If ForbiddenDecimalCharacter(SensAlpha.Text, SensBeta.Text) Then
                 CommaUsedInNumericEntry = True
             Else
-                Dim c, v As Double
-                c = CDbl(SensAlpha.Text)
-                v = CDbl(SensBeta.Text)
-                If c > 0 And v > 0 Then
+                Dim alphaValue, betaValue As Double
+                alphaValue = CDbl(SensAlpha.Text)
+                betaValue = CDbl(SensBeta.Text)
+                If alphaValue > 0 And betaValue > 0 Then
                     ResultOK = True
                 End If
             End If
@@ -264,10 +264,10 @@ Public Class Test
                 If ForbiddenDecimalCharacter(SpecAlpha.Text, SpecBeta.Text) Then
                     CommaUsedInNumericEntry = True
                 Else
-                    Dim c, v As Double
-                    c = CDbl(SpecAlpha.Text)
-                    v = CDbl(SpecBeta.Text)
-                    If c > 0 And v > 0 Then
+                    Dim alphaValue, betaValue As Double
+                    alphaValue = CDbl(SpecAlpha.Text)
+                    betaValue = CDbl(SpecBeta.Text)
+                    If alphaValue > 0 And betaValue > 0 Then
                         ResultOK = True
                     End If
                 End If
@@ -391,7 +391,7 @@ Public Class Test
 		End If
 	End Sub
 
-	Private Sub MenuItem2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+	Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
 		System.Diagnostics.Process.Start(InstructionsManual)
 	End Sub
 
